@@ -1,0 +1,11 @@
+Public Class Form3
+
+    ''' <summary>
+    ''' InitializeComponent builds the controls and the timer's container, which Dispose later
+    ''' frees.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class
