@@ -11,7 +11,7 @@ Partial Class Form3
     End Sub
 
     'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer = Nothing
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
